@@ -20,9 +20,10 @@ Public Class FormTests
         Return shown
     End Function
 
-    ' Clicks the picture, closes the message box that follows, and returns its caption and what bcdedit stored.
-    Private Shared Function ClickAndReadStore(pick As Func(Of Form1, PictureBox)) As String()
-        Dim store As String = IO.Path.GetTempFileName()
+    ' Clicks the picture, closes the message box that follows, and returns its caption and what bcdedit stored
+    ' (Nothing when it could not write the store).
+    Private Shared Function ClickAndReadStore(pick As Func(Of Form1, PictureBox), Optional store As String = Nothing) As String()
+        If store Is Nothing Then store = IO.Path.GetTempFileName()
         Environment.SetEnvironmentVariable("BCD_STORE", store)
         Dim caption As String = Nothing
         RunProgram(
@@ -43,7 +44,12 @@ Public Class FormTests
                 GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pick(form), {EventArgs.Empty})
                 closer.Stop()
             End Sub)
-        Return {caption, IO.File.ReadAllText(store).Trim()}
+        Return {caption, If(IO.File.Exists(store), IO.File.ReadAllText(store).Trim(), Nothing)}
+    End Function
+
+    ' A store in a folder that does not exist, so bcdedit fails as it does without administrator rights.
+    Private Shared Function UnwritableStore() As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString(), "store")
     End Function
 
     <Fact>
@@ -60,10 +66,12 @@ Public Class FormTests
     <Fact>
     Public Sub LegacyClickSetsLegacyPolicy()
         Assert.Equal({"Success", "{default} bootmenupolicy legacy"}, ClickAndReadStore(Function(f) f.PictureBox1))
+        Assert.Equal({"Error", Nothing}, ClickAndReadStore(Function(f) f.PictureBox1, UnwritableStore()))
     End Sub
 
     <Fact>
     Public Sub MetroClickSetsStandardPolicy()
         Assert.Equal({"Success", "{default} bootmenupolicy standard"}, ClickAndReadStore(Function(f) f.PictureBox2))
+        Assert.Equal({"Error", Nothing}, ClickAndReadStore(Function(f) f.PictureBox2, UnwritableStore()))
     End Sub
 End Class
